@@ -1,0 +1,3 @@
+Public Class FormMain
+
+End Class
