@@ -224,6 +224,12 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            ExpandedBounds = New Rectangle(Left, Top, CInt(ExpandedBounds.Width * factor.Width), CInt(ExpandedBounds.Height * factor.Height))
+            If Not 展开 Then Height = 标题高度
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Dim 标题 = New Rectangle(0, 0, Width - 1, 标题高度 - 1)
             e.Graphics.FillRectangle(SystemBrushes.ControlLight, 标题)
