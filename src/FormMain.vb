@@ -95,7 +95,7 @@ Public Class FormMain
                 Dim 商品列表 As Object() = 取数据(阿里妈妈地址 & "search?page=" & 页 & "&size=" & 每页数量)("items")
                 If 商品列表.Length = 0 Then Exit Do
                 For Each 商品 In 商品列表
-                    If 停止 Then Exit For
+                    If 停止 Then Exit Do
                     收集商品(商品)
                 Next
                 界面(Sub() ProgressBarX1.Value = Math.Min(ProgressBarX1.Maximum, ProgressBarX1.Value + 1))
@@ -235,7 +235,15 @@ Public Class FormMain
             宝贝推广地址ToolStripMenuItem.Click, 店铺推广地址ToolStripMenuItem.Click, 计划地址ToolStripMenuItem.Click,
             ToolStripMenuItem20.Click, ToolStripMenuItem21.Click, ToolStripMenuItem24.Click
         Dim 行 = 所在表格(sender).CurrentRow
-        If 行 IsNot Nothing AndAlso 行.Cells(CInt(sender.Tag)).Value & "" <> "" Then Process.Start(行.Cells(CInt(sender.Tag)).Value)
+        If 行 IsNot Nothing AndAlso 行.Cells(CInt(sender.Tag)).Value & "" <> "" Then 打开(行.Cells(CInt(sender.Tag)).Value)
+    End Sub
+
+    Private Sub 打开(ByVal 地址 As String)
+        Try
+            Process.Start(地址)
+        Catch ex As ComponentModel.Win32Exception
+            MsgBox("无法打开浏览器：" & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub ButtonX7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonX7.Click
@@ -246,7 +254,7 @@ Public Class FormMain
         Dim 答复 = 取数据(软件服务器 & "version")
         If New Version(答复("version")) > My.Application.Info.Version Then
             If MsgBox("发现新版本 " & 答复("version") & "，是否打开下载地址？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "程序升级") = MsgBoxResult.Yes Then
-                Process.Start(答复("url"))
+                打开(答复("url"))
             End If
         Else
             MsgBox("当前已是最新版本 " & My.Application.Info.Version.ToString, MsgBoxStyle.Information, "程序升级")
