@@ -61,6 +61,16 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
+    Public Sub J3_网站不通时报出错误并结束()
+        Using 环境 As New 测试环境
+            环境.关闭服务()
+            环境.采集(2)
+            Assert.StartsWith("采集出错：", 环境.窗口.LabelX1.Text)
+            Assert.Equal(0, 环境.窗口.DataGridViewX4.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J3a_过滤重复时再次采集不加行()
         Using 环境 As New 测试环境(20)
             环境.窗口.CheckBox4.Checked = False

@@ -75,10 +75,14 @@ Public Class 测试环境
         Return 表格.Rows.Cast(Of DataGridViewRow).Select(Function(行) CStr(行.Cells(序号).Value) & "").ToArray
     End Function
 
+    Public Sub 关闭服务()
+        If Not 服务.HasExited Then 服务.Kill()
+        服务.WaitForExit()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         窗口.Dispose()
-        服务.Kill()
-        服务.WaitForExit()
+        关闭服务()
     End Sub
 
 End Class
