@@ -242,7 +242,11 @@ Public Class FormMain
         Try
             Process.Start(地址)
         Catch ex As ComponentModel.Win32Exception
-            MsgBox("无法打开浏览器：" & ex.Message, MsgBoxStyle.Exclamation)
+            Try
+                Process.Start("xdg-open", 地址)
+            Catch 错误 As ComponentModel.Win32Exception
+                MsgBox("无法打开浏览器：" & 错误.Message, MsgBoxStyle.Exclamation)
+            End Try
         End Try
     End Sub
 
@@ -251,7 +255,13 @@ Public Class FormMain
     End Sub
 
     Private Sub ButtonX6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonX6.Click
-        Dim 答复 = 取数据(软件服务器 & "version")
+        Dim 答复
+        Try
+            答复 = 取数据(软件服务器 & "version")
+        Catch ex As WebException
+            MsgBox("无法连接升级服务器：" & ex.Message, MsgBoxStyle.Exclamation, "程序升级")
+            Return
+        End Try
         If New Version(答复("version")) > My.Application.Info.Version Then
             If MsgBox("发现新版本 " & 答复("version") & "，是否打开下载地址？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "程序升级") = MsgBoxResult.Yes Then
                 打开(答复("url"))

@@ -237,6 +237,26 @@ Public Class FormMainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub J7_在浏览器打开_当前行地址交给xdg_open()
+        Dim 目录 = 图片目录(), 记录 = Path.Combine(目录, "地址.txt"), 原路径 = Environment.GetEnvironmentVariable("PATH")
+        File.WriteAllText(Path.Combine(目录, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > '" & 记录 & "'" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x " & Path.Combine(目录, "xdg-open")) With {.UseShellExecute = False}).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", 目录 & ":" & 原路径)
+        Try
+            Using 环境 As New 测试环境(3)
+                环境.采集(1, 1)
+                Dim 表 = 环境.窗口.DataGridViewX4
+                表.CurrentCell = 表.Rows(1).Cells(0)
+                环境.窗口.宝贝地址ToolStripMenuItem1.PerformClick()
+                测试环境.等待(Function() File.Exists(记录) AndAlso File.ReadAllText(记录) <> "")
+                Assert.Equal(表.Rows(1).Cells(2).Value, File.ReadAllText(记录).Trim)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("PATH", 原路径)
+        End Try
+    End Sub
+
     Private Shared Function 选中(表 As DataGridView) As IEnumerable(Of DataGridViewRow)
         Return 表.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Selected)
     End Function
@@ -270,6 +290,16 @@ Public Class FormMainTests
         Using 环境 As New 测试环境(最新版本:=最新版本)
             环境.窗口.SuperTabControl1.SelectedTabIndex = 3
             Assert.StartsWith(消息开头, 环境.对话(Sub() 环境.窗口.ButtonX6.PerformClick(), 按钮))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J10_程序升级_服务器不通时报出并继续运行()
+        Using 环境 As New 测试环境
+            环境.关闭服务()
+            环境.窗口.SuperTabControl1.SelectedTabIndex = 3
+            Assert.StartsWith("无法连接升级服务器：", 环境.对话(Sub() 环境.窗口.ButtonX6.PerformClick(), "OK"))
+            Assert.True(环境.窗口.Visible)
         End Using
     End Sub
 
