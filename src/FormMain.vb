@@ -204,7 +204,9 @@ Public Class FormMain
     End Function
 
     Private Sub 复制(ByVal 行 As IEnumerable(Of String))
-        If 行.Any Then Clipboard.SetText(String.Join(vbCrLf, 行))
+        If Not 行.Any Then Return
+        Dim 文本 = String.Join(vbCrLf, 行)
+        If 文本 = "" Then Clipboard.Clear() Else Clipboard.SetText(文本)
     End Sub
 
     Private Sub 删除选择内容(ByVal sender As Object, ByVal e As EventArgs) Handles 删除ToolStripMenuItem.Click, ToolStripMenuItem1.Click

@@ -215,8 +215,10 @@ Public Class FormMainTests
             Assert.Equal("原样", Clipboard.GetText)
             Assert.Equal(3, 表.Rows.Count)
             Dim 行 = 表.Rows.Cast(Of DataGridViewRow).OrderBy(Function(r) CStr(r.Cells(0).Value)).ToArray
-            行(0).Selected = True
             行(2).Selected = True
+            窗.申请佣金ToolStripMenuItem.PerformClick()
+            Assert.Equal("", Clipboard.GetText)
+            行(0).Selected = True
             窗.单价ToolStripMenuItem.PerformClick()
             Assert.Equal(String.Join(vbCrLf, 选中(表).Select(Function(r) CStr(r.Cells(6).Value))), Clipboard.GetText)
             窗.TextBoxX4.Text = "好物："

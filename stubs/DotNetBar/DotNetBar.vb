@@ -265,7 +265,9 @@ Namespace DevComponents.DotNetBar.Controls
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             e.Graphics.DrawRectangle(SystemPens.ControlDark, 0, 0, Width - 1, Height - 1)
             e.Graphics.DrawLine(SystemPens.ControlDark, 0, 20, Width, 20)
-            TextRenderer.DrawText(e.Graphics, Text, New Font(Font, FontStyle.Bold), New Point(6, 3), ForeColor)
+            Using 粗体 As New Font(Font, FontStyle.Bold)
+                TextRenderer.DrawText(e.Graphics, Text, 粗体, New Point(6, 3), ForeColor)
+            End Using
             MyBase.OnPaint(e)
         End Sub
 

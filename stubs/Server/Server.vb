@@ -43,7 +43,9 @@ Module Server
                     End SyncLock
                     写(c, New With {.url = 链接})
                 Case "click"
-                    If Not 已发推广.Contains(根 & String.Join("/", 段)) Then Throw New FileNotFoundException
+                    SyncLock 已发推广
+                        If Not 已发推广.Contains(根 & String.Join("/", 段)) Then Throw New FileNotFoundException
+                    End SyncLock
                     c.Response.Redirect(根 & If(段(1) = "item", "item?id=", "shop?id=") & 段(2))
                 Case "short"
                     SyncLock 短链接
@@ -51,7 +53,9 @@ Module Server
                         发送(c, Encoding.UTF8.GetBytes(根 & "t/" & (短链接.Count - 1)), "text/plain; charset=utf-8")
                     End SyncLock
                 Case "t"
-                    c.Response.Redirect(短链接(CInt(段(1))))
+                    SyncLock 短链接
+                        c.Response.Redirect(短链接(CInt(段(1))))
+                    End SyncLock
                 Case "plans"
                     写(c, New With {.plans = 商品.Where(Function(i) i(3) = q("sellerId") AndAlso i.Length > 12).GroupBy(Function(i) i(10)).
                         Select(Function(g) New With {.id = g.Key, .name = g.First()(11), .rate = CDec(g.First()(12)),
