@@ -9,7 +9,7 @@ Public Class FormMainTests
     End Function
 
     <Fact>
-    Public Sub J1_启动后四个标签切换面板_功能设置展开收起()
+    Public Sub 启动后四个标签切换面板_功能设置展开收起()
         Using 环境 As New 测试环境
             Dim 窗 = 环境.窗口
             Assert.Equal({"网页登陆", "数据浏览", "申请高佣金", "关于软件"}, 窗.SuperTabControl1.Tabs.Select(Function(t) t.Text))
@@ -29,7 +29,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J3_两个线程采集页数内每件商品一行带推广链接()
+    Public Sub 两个线程采集页数内每件商品一行带推广链接()
         Using 环境 As New 测试环境(50)
             Dim 窗 = 环境.窗口
             窗.CheckBox4.Checked = False
@@ -51,7 +51,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J3_空页结束采集()
+    Public Sub 空页结束采集()
         Using 环境 As New 测试环境(30)
             环境.窗口.CheckBox4.Checked = False
             环境.采集(100, 3)
@@ -61,7 +61,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J3_网站不通时报出错误并结束()
+    Public Sub 网站不通时报出错误并结束()
         Using 环境 As New 测试环境
             环境.关闭服务()
             环境.采集(2)
@@ -71,7 +71,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J3a_过滤重复时再次采集不加行()
+    Public Sub 过滤重复时再次采集不加行()
         Using 环境 As New 测试环境(20)
             环境.窗口.CheckBox4.Checked = False
             环境.采集(1)
@@ -84,7 +84,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J3a_转换短地址_短链接通向推广链接()
+    Public Sub 转换短地址_短链接通向推广链接()
         Using 环境 As New 测试环境(3)
             环境.窗口.CheckBox4.Checked = False
             环境.采集(1)
@@ -97,7 +97,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J3a_申请高佣金_取最高计划并加未申请行()
+    Public Sub 申请高佣金_取最高计划并加未申请行()
         Using 环境 As New 测试环境(6)
             Dim 窗 = 环境.窗口
             窗.CheckBox4.Checked = False
@@ -116,7 +116,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J3a_下载宝贝图片_小图与大图()
+    Public Sub 下载宝贝图片_小图与大图()
         Using 环境 As New 测试环境(3)
             Dim 窗 = 环境.窗口
             Dim 小 = 图片目录(), 大 = 图片目录()
@@ -136,7 +136,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J4_停止后线程结束_再开始可用()
+    Public Sub 停止后线程结束_再开始可用()
         Using 环境 As New 测试环境(2000)
             Dim 窗 = 环境.窗口
             窗.CheckBox4.Checked = False
@@ -157,7 +157,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J5_导出CSV_表头在前_逗号引号加引号_中文UTF8()
+    Public Sub 导出CSV_表头在前_逗号引号加引号_中文UTF8()
         Using 环境 As New 测试环境(2, 名字:=Function(i) If(i = 0, "短袖,""纯棉""T恤", "长裙"))
             Dim 窗 = 环境.窗口
             窗.CheckBox4.Checked = False
@@ -180,7 +180,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J6_申请高佣金_每个未申请行写入答复_同一计划第二次被拒()
+    Public Sub 申请高佣金_每个未申请行写入答复_同一计划第二次被拒()
         Using 环境 As New 测试环境(6)
             Dim 窗 = 环境.窗口
             窗.CheckBox4.Checked = False
@@ -200,7 +200,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J7_表格菜单_删除_复制列_超级复制()
+    Public Sub 表格菜单_删除_复制列_超级复制()
         Using 环境 As New 测试环境(3)
             Dim 窗 = 环境.窗口
             窗.CheckBox4.Checked = False
@@ -240,7 +240,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J7_在浏览器打开_当前行地址交给xdg_open()
+    Public Sub 在浏览器打开_当前行地址交给xdg_open()
         Dim 目录 = 图片目录(), 记录 = Path.Combine(目录, "地址.txt"), 原路径 = Environment.GetEnvironmentVariable("PATH")
         File.WriteAllText(Path.Combine(目录, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > '" & 记录 & "'" & vbLf)
         Process.Start(New ProcessStartInfo("chmod", "+x " & Path.Combine(目录, "xdg-open")) With {.UseShellExecute = False}).WaitForExit()
@@ -264,7 +264,7 @@ Public Class FormMainTests
     End Function
 
     <Fact>
-    Public Sub J8_浏览选定图片路径_采集存到那里()
+    Public Sub 浏览选定图片路径_采集存到那里()
         Using 环境 As New 测试环境(2)
             Dim 窗 = 环境.窗口
             Dim 目录 = 图片目录()
@@ -277,7 +277,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J9_机器码_授权被拒仍未注册()
+    Public Sub 机器码_授权被拒仍未注册()
         Using 环境 As New 测试环境
             Dim 窗 = 环境.窗口
             Assert.Matches("^[0-9A-F]{16}$", 窗.LinkLabel1.Text)
@@ -288,7 +288,7 @@ Public Class FormMainTests
     <Theory>
     <InlineData("9.0.0.0", "发现新版本 9.0.0.0", "No")>
     <InlineData("1.0.0.0", "当前已是最新版本", "OK")>
-    Public Sub J10_程序升级(最新版本 As String, 消息开头 As String, 按钮 As String)
+    Public Sub 程序升级(最新版本 As String, 消息开头 As String, 按钮 As String)
         Using 环境 As New 测试环境(最新版本:=最新版本)
             环境.窗口.SuperTabControl1.SelectedTabIndex = 3
             Assert.StartsWith(消息开头, 环境.对话(Sub() 环境.窗口.ButtonX6.PerformClick(), 按钮))
@@ -296,7 +296,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J10_程序升级_服务器不通时报出并继续运行()
+    Public Sub 程序升级_服务器不通时报出并继续运行()
         Using 环境 As New 测试环境
             环境.关闭服务()
             环境.窗口.SuperTabControl1.SelectedTabIndex = 3
@@ -306,7 +306,7 @@ Public Class FormMainTests
     End Sub
 
     <Fact>
-    Public Sub J11_软件著作权()
+    Public Sub 软件著作权()
         Using 环境 As New 测试环境
             环境.窗口.SuperTabControl1.SelectedTabIndex = 3
             Assert.Equal("阿里妈妈数据采集程序 1.0.0.0" & vbCrLf & "Copyright © NorleDex 2026", 环境.对话(Sub() 环境.窗口.ButtonX5.PerformClick(), "OK"))
