@@ -257,7 +257,7 @@ Public Class FormMain
     End Sub
 
     Private Sub ButtonX6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonX6.Click
-        Dim 答复
+        Dim 答复 As Object
         Try
             答复 = 取数据(软件服务器 & "version")
         Catch ex As WebException
